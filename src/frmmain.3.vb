@@ -15,13 +15,6 @@ Partial Public Class frmmain
     End Function
 
     ''' <summary>
-    ''' The ANSI entry points convert strings through the system code page, so captions or paths
-    ''' with characters outside it do not survive the round trip. Declare passes a ByVal String as a
-    ''' writable buffer, which is how strBuffer receives the value.
-    ''' </summary>
-    Private Declare Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
-    Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
-    ''' <summary>
     ''' The file is always settings.ini beside the executable, the same file LoadValuesInternet
     ''' reads. Leaving Value as Nothing removes the key, and leaving Key as Nothing removes the
     ''' whole section.

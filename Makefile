@@ -1,0 +1,17 @@
+# Builds the program, the stand-ins under stubs/ and the tests; runs the tests or the program under Mono.
+APP := src/bin/Debug/net48
+TESTS := tests/bin/Debug/net48
+NUGET := $(shell dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+
+.PHONY: build test run
+
+build:
+	dotnet build src/EasyModeXP.vbproj -nologo -v q
+
+test:
+	dotnet build tests/EasyModeXP.Tests.vbproj -nologo -v q
+	cp $(NUGET)xunit.runner.console/2.9.3/tools/net48/xunit.* $(TESTS)/
+	cd $(TESTS) && xvfb-run -a mono xunit.console.exe EasyModeXP.Tests.dll -parallel none
+
+run: build
+	cd $(APP) && if [ -n "$$DISPLAY" ]; then mono EasyModeXP.exe; else xvfb-run -a mono EasyModeXP.exe; fi
