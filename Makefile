@@ -1,14 +1,22 @@
 # Builds the program, the stand-ins under stubs/ and the tests; runs the tests or the program under Mono.
 APP := src/bin/Debug/net48
 TESTS := tests/bin/Debug/net48
+STUBS := stubs/build
 NUGET := $(shell dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+LIBS := $(patsubst stubs/%.c,$(STUBS)/lib%.so,$(wildcard stubs/*.c))
+# Mono loads the stand-ins for the Windows DLLs from here.
+export LD_LIBRARY_PATH := $(CURDIR)/$(STUBS)$(if $(LD_LIBRARY_PATH),:$(LD_LIBRARY_PATH))
 
 .PHONY: build test run
 
-build:
+$(STUBS)/lib%.so: stubs/%.c
+	mkdir -p $(STUBS)
+	gcc -shared -fPIC -O2 -Wall -o $@ $<
+
+build: $(LIBS)
 	dotnet build src/EasyModeXP.vbproj -nologo -v q
 
-test:
+test: $(LIBS)
 	dotnet build tests/EasyModeXP.Tests.vbproj -nologo -v q
 	cp $(NUGET)xunit.runner.console/2.9.3/tools/net48/xunit.* $(TESTS)/
 	cd $(TESTS) && xvfb-run -a mono xunit.console.exe EasyModeXP.Tests.dll -parallel none
