@@ -60,6 +60,20 @@ Module TestFiles
         Return main
     End Function
 
+    ''' <summary>Answers the next message boxes, in order, by closing each with that result.</summary>
+    Public Sub AnswerMessageBoxes(ByVal ParamArray answers() As DialogResult)
+        Dim waiting As New Queue(Of DialogResult)(answers)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                    If waiting.Count > 0 Then box.DialogResult = waiting.Dequeue()
+                Next
+                If waiting.Count = 0 Then timer.Dispose()
+            End Sub
+        timer.Start()
+    End Sub
+
     Public Sub CloseAll()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Close()
