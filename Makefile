@@ -6,6 +6,8 @@ NUGET := $(shell dotnet nuget locals global-packages -l | sed 's/^global-package
 LIBS := $(patsubst stubs/%.c,$(STUBS)/lib%.so,$(wildcard stubs/*.c))
 # Mono loads the stand-ins for the Windows DLLs from here.
 export LD_LIBRARY_PATH := $(CURDIR)/$(STUBS)$(if $(LD_LIBRARY_PATH),:$(LD_LIBRARY_PATH))
+# Mono's registry folder, with the key the about window reads (stubs/registry.sh).
+export MONO_REGISTRY_PATH := $(CURDIR)/$(STUBS)/registry
 
 .PHONY: build test run
 
@@ -19,7 +21,9 @@ build: $(LIBS)
 test: $(LIBS)
 	dotnet build tests/EasyModeXP.Tests.vbproj -nologo -v q
 	cp $(NUGET)xunit.runner.console/2.9.3/tools/net48/xunit.* $(TESTS)/
+	sh stubs/registry.sh
 	cd $(TESTS) && xvfb-run -a mono xunit.console.exe EasyModeXP.Tests.dll -parallel none
 
 run: build
+	sh stubs/registry.sh
 	cd $(APP) && if [ -n "$$DISPLAY" ]; then mono EasyModeXP.exe; else xvfb-run -a mono EasyModeXP.exe; fi
