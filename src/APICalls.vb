@@ -26,6 +26,12 @@ Module APICalls
     ByVal nCmdShow As Integer) As Boolean
     End Function
 
+    <DllImport("user32.dll", EntryPoint:="FindWindowA")> _
+    Public Function FindWindow( _
+    ByVal lpClassName As String, _
+    ByVal lpWindowName As String) As IntPtr
+    End Function
+
     <DllImport("user32.dll", EntryPoint:="IsIconic")> _
     Public Function IsIconic( _
     ByVal hWnd As IntPtr) As Boolean

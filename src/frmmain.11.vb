@@ -860,7 +860,7 @@ Partial Public Class frmmain
     ''' restores this window. Hide keeps the form and its current state alive rather than closing
     ''' it.
     ''' </summary>
-    Private Sub FullDesktopModeToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfdm.Click
+    Private Sub FullDesktopModeToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfdm.Click, rcfdm.Click, ToolStripButton17.Click
         Me.Hide()
         noti.Visible = True
     End Sub
@@ -940,7 +940,7 @@ Partial Public Class frmmain
         shutdown.Show()
     End Sub
 
-    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
+    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click, rcse.Click
         ' Same Focus/MaximizeBox guard, applied to the switcher window.
         If easyswitcher.Focus = MaximizeBox Then
             Exit Sub
@@ -948,7 +948,7 @@ Partial Public Class frmmain
         easyswitcher.Show()
     End Sub
 
-    Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton13.Click
+    Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton13.Click, rcsw.Click
         ' Same Focus/MaximizeBox guard, applied to the webcam window.
         If webcam.Focus = MaximizeBox Then
             Exit Sub
