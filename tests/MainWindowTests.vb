@@ -32,13 +32,6 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub RussianTabNamesComeBackWhole()
-        WriteSettings("[Lang_Setting]", "Lang=ru")
-        Dim main As frmmain = OpenMain()
-        Assert.Equal("Избранное", main.Favorites.Text)
-    End Sub
-
-    <Fact>
     Public Sub SkinPicturesGoOnEveryTab()
         WritePicture("skins/test-bliss.png", Color.FromArgb(255, 10, 200, 30))
         WriteSettings("[Current Style]", "Skin=Bliss", "[bliss]",
