@@ -280,10 +280,10 @@ Public Class webcam
         Dim data As IDataObject
         Dim bmap As Image
 
-        'Retrieve the image from clipboard.
+        'Retrieve the image from clipboard. Mono gives no data object at all for an empty clipboard.
         data = Clipboard.GetDataObject()
 
-        If data.GetDataPresent(GetType(System.Drawing.Bitmap)) Then
+        If data IsNot Nothing AndAlso data.GetDataPresent(GetType(System.Drawing.Bitmap)) Then
 
             'Convert the format
             bmap = CType(data.GetData(GetType(System.Drawing.Bitmap)), Image)

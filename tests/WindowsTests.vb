@@ -93,4 +93,16 @@ Public Class WindowsTests
         Assert.True(camera.btnStart.Enabled)
     End Sub
 
+    <Fact>
+    Public Sub WebcamSaveWithoutAFrameOnTheClipboardKeepsThePreviewRunning()
+        WriteSettings("[Lang_Setting]", "Lang=en")
+        OpenMain().ToolStripButton13.PerformClick()
+        Dim camera As webcam = Easy_Mode_XP.My.MyProject.Forms.webcam
+        camera.btnStart.PerformClick()
+        Clipboard.Clear()
+        camera.btnSave.PerformClick()
+        Assert.True(camera.btnSave.Enabled AndAlso camera.btnStop.Enabled)
+        Assert.Null(camera.picCapture.Image)
+    End Sub
+
 End Class
