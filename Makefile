@@ -22,7 +22,10 @@ test: $(LIBS)
 	dotnet build tests/EasyModeXP.Tests.vbproj -nologo -v q
 	cp $(NUGET)xunit.runner.console/2.9.3/tools/net48/xunit.* $(TESTS)/
 	sh stubs/registry.sh
-	cd $(TESTS) && xvfb-run -a mono xunit.console.exe EasyModeXP.Tests.dll -parallel none
+	cd $(TESTS) && { xvfb-run -a mono xunit.console.exe EasyModeXP.Tests.dll -parallel none; echo $$? > xunit.rc; } | tee xunit.log
+	@sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' $(TESTS)/xunit.log | \
+		awk '{ print $$1 - $$2 - $$3 - $$4 " passed, " $$2 + $$3 " failed, " $$4 " skipped" }'
+	@exit $$(cat $(TESTS)/xunit.rc)
 
 run: build
 	sh stubs/registry.sh
