@@ -227,14 +227,14 @@ Public Class Editor
 #End Region
 
     ''' <summary>
-    ''' Picks the program to launch, starting in Program Files. txtapp changes only when FileName is
-    ''' non-empty.
+    ''' Picks the program to launch, starting in Program Files. txtapp changes only when a file is
+    ''' picked and FileName is non-empty.
     ''' </summary>
     Private Sub btnfile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfile.Click
         With ofdapp
             .InitialDirectory = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles)
             .Filter = "All files (*.*)|*.*"
-            .ShowDialog()
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
             If ofdapp.FileName = "" Then
             Else
                 txtapp.Text = ofdapp.FileName
@@ -252,7 +252,7 @@ Public Class Editor
         With ofdico
             .InitialDirectory = Application.StartupPath & "\icons"
             .Filter = "PNG files (*.png)|*.png|JPG files (*.jpg)|*.jpg|ICO files (*.ico)|*.ico|GIF files (*.gif)|*.gif"
-            .ShowDialog()
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
             If ofdico.FileName = "" Then
             Else
 
@@ -803,45 +803,46 @@ MsgBox(GetINI(Application.StartupPath & "\lang\langru.ini", "Language_RU", "msgb
 
     ''' <summary>
     ''' The dialog is shown only inside the language branches, so with an unknown Lang code no
-    ''' dialog appears. SelectedPath is copied to txtapp after the branches in every case, and an
-    ''' empty path clears txtapp and disables it.
+    ''' dialog appears. SelectedPath is copied to txtapp after the branches only when a folder is
+    ''' picked; Cancel keeps txtapp as it is.
     ''' </summary>
     Private Sub btnfolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfolder.Click
+        Dim picked As DialogResult
         With fbd
             .ShowNewFolderButton = True
 
             '****************Folderbrowser Desctription****************
             If GetINI(Application.StartupPath & "\settings.ini", "Lang_Setting", "Lang") = "de" Then
                 .Description = GetINI(Application.StartupPath & "\lang\langde.ini", "Language_DE", "btnfolder")
-                .ShowDialog()
+                picked = .ShowDialog()
             End If
             '**********************************************************
             If GetINI(Application.StartupPath & "\settings.ini", "Lang_Setting", "Lang") = "fr" Then
                 .Description = GetINI(Application.StartupPath & "\lang\langfr.ini", "Language_FR", "btnfolder")
-                .ShowDialog()
+                picked = .ShowDialog()
             End If
             '********************************************************
             If GetINI(Application.StartupPath & "\settings.ini", "Lang_Setting", "Lang") = "it" Then
                 .Description = GetINI(Application.StartupPath & "\lang\langit.ini", "Language_IT", "btnfolder")
-                .ShowDialog()
+                picked = .ShowDialog()
             End If
             '********************************************************
             If GetINI(Application.StartupPath & "\settings.ini", "Lang_Setting", "Lang") = "en" Then
                 .Description = GetINI(Application.StartupPath & "\lang\langen.ini", "Language_EN", "btnfolder")
-                .ShowDialog()
+                picked = .ShowDialog()
             End If
             '********************************************************
             If GetINI(Application.StartupPath & "\settings.ini", "Lang_Setting", "Lang") = "sp" Then
                 .Description = GetINI(Application.StartupPath & "\lang\langsp.ini", "Language_SP", "btnfolder")
-                .ShowDialog()
+                picked = .ShowDialog()
             End If
             '********************************************************
             If GetINI(Application.StartupPath & "\settings.ini", "Lang_Setting", "Lang") = "ru" Then
                 .Description = GetINI(Application.StartupPath & "\lang\langru.ini", "Language_RU", "btnfolder")
-                .ShowDialog()
+                picked = .ShowDialog()
             End If
             '********************************************************
-            txtapp.Text = .SelectedPath
+            If picked = DialogResult.OK Then txtapp.Text = .SelectedPath
         End With
 
         Exit Sub
@@ -862,6 +863,7 @@ MsgBox(GetINI(Application.StartupPath & "\lang\langru.ini", "Language_RU", "msgb
         Dim theRectangle As New Rectangle(0, 0, Me.Width, Me.Height)
         Dim theBrush As New Drawing2D.LinearGradientBrush(theRectangle, Color.White, Color.LightSteelBlue, Drawing2D.LinearGradientMode.ForwardDiagonal)
         e.Graphics.FillRectangle(theBrush, theRectangle)
+        theBrush.Dispose()
     End Sub
     '************************************************
 

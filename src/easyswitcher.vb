@@ -173,6 +173,7 @@ Public Class easyswitcher
         Dim r As New Rectangle(0, 0, Width, Height)
         Dim b As New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.White, Color.LightSteelBlue, System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
         e.Graphics.FillRectangle(b, r)
+        b.Dispose()
 
     End Sub
 

@@ -576,14 +576,12 @@ Public Class frmconfig
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llbackcolor.LinkClicked
         ' One ColorDialog serves both swatches, so it opens on whichever colour was last chosen
-        ' for either.
-        color.ShowDialog()
-        piccolor.BackColor = color.Color
+        ' for either. Cancel keeps the swatch's own colour.
+        If color.ShowDialog() = DialogResult.OK Then piccolor.BackColor = color.Color
     End Sub
 
     Private Sub llcaptioncolor_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llcaptioncolor.LinkClicked
-        color.ShowDialog()
-        piccolor2.BackColor = color.Color
+        If color.ShowDialog() = DialogResult.OK Then piccolor2.BackColor = color.Color
     End Sub
 
     Private Sub checkborder_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkborder.CheckedChanged
@@ -625,6 +623,7 @@ Public Class frmconfig
         ' The base OnPaint is not called, so Paint event handlers attached to this form are not
         ' raised.
         e.Graphics.FillRectangle(lgb, rect)
+        lgb.Dispose()
     End Sub
 
     ''' <summary>

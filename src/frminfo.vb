@@ -177,6 +177,7 @@ Public Class frminfo
         br = New LinearGradientBrush(r, Color.White, Color.LightSteelBlue, LinearGradientMode.ForwardDiagonal)
 
         e.Graphics.FillRectangle(br, r)
+        br.Dispose()
     End Sub
 
     Public Function GetCPUSpeed() As String
@@ -184,6 +185,7 @@ Public Class frminfo
         ' Only the first processor's key is read. When "~MHz" is absent, the default 0 gives "0
         ' MHz".
         Dim Speed As Integer = CInt(rk.GetValue("~MHz", 0))
+        rk.Close()
         ' Values under 1000 stay in MHz. From 1000 up they are divided and shown with at most two
         ' decimals: 2400 gives "2.4 GHz", 2394 gives "2.39 GHz" and 800 gives "800 MHz".
         Return If(Speed < 1000, Format(Speed, "##0.##") & " MHz", Format(Speed / 1000, "##0.##") & " GHz")

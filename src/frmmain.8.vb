@@ -146,7 +146,7 @@ Partial Public Class frmmain
         ' A missing or non-numeric colour value is skipped, so that property keeps its designer
         ' value.
         On Error Resume Next
-        For Each s As Button In Me.Internet.Controls
+        For Each s As Control In Me.Internet.Controls
             If TypeOf s Is Button Then
 
                 Dim btn As Button = s

@@ -58,6 +58,13 @@ Public Class mytheme
     End Sub
 
     ''' <summary>
+    ''' Closing the dialog by its close box also returns to the config form that Load hid.
+    ''' </summary>
+    Private Sub mytheme_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        frmconfig.Show()
+    End Sub
+
+    ''' <summary>
     ''' Browse button for tab 1. The buttons do not follow tab order: Button6 serves tab 2, Button5
     ''' tab 3, Button4 tab 4, Button3 tab 5, Button2 tab 6 and Button7 tab 7.
     ''' </summary>
@@ -179,8 +186,8 @@ Public Class mytheme
             btnmythemeclose.Text = GetINI(Application.StartupPath & "\lang\langru.ini", "Language_RU", "mythemebtnchancel")
         End If
 
-        ' frmconfig stays hidden while this dialog is open. Both the Close and OK handlers show it
-        ' again.
+        ' frmconfig stays hidden while this dialog is open. FormClosed shows it again, however
+        ' this dialog is closed.
         frmconfig.Hide()
 
 
@@ -327,5 +334,6 @@ Public Class mytheme
                       (rect, Color.White, Color.LightSteelBlue, Drawing2D.LinearGradientMode.ForwardDiagonal)
         ' MyBase.OnPaint is not called, so Paint handlers attached to this form do not run.
         e.Graphics.FillRectangle(b, rect)
+        b.Dispose()
     End Sub
 End Class

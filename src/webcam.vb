@@ -339,6 +339,7 @@ Public Class webcam
         Dim r As New Rectangle(0, 0, Me.Width, Me.Height)
         Dim b As New LinearGradientBrush(r, Color.White, Color.LightSteelBlue, LinearGradientMode.ForwardDiagonal)
         e.Graphics.FillRectangle(b, r)
+        b.Dispose()
     End Sub
 
 End Class

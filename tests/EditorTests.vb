@@ -56,6 +56,21 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub CancelledPickersKeepTheProgramAndIcon()
+        WriteSettings("[Lang_Setting]", "Lang=en")
+        Dim editor As Editor = OpenEditor()
+        FillTile(editor, "Play - Button 3", "/usr/bin/game", "Game", "/icons/game.png")
+        editor.ofdapp.FileName = "/usr/bin/old"
+        editor.ofdico.FileName = "/icons/old.png"
+        For Each picker As Button In {editor.btnfile, editor.btnico, editor.btnfolder}
+            AnswerMessageBoxes(DialogResult.Cancel)
+            picker.PerformClick()
+        Next
+        Assert.Equal("/usr/bin/game", editor.txtapp.Text)
+        Assert.Equal("/icons/game.png", editor.txticon.Text)
+    End Sub
+
+    <Fact>
     Public Sub EmptyFieldIsMarkedAndNothingIsSaved()
         WriteSettings("[Lang_Setting]", "Lang=en")
         Dim editor As Editor = OpenEditor()

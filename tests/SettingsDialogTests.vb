@@ -120,7 +120,7 @@ Public Class SettingsDialogTests
     End Sub
 
     <Fact>
-    Public Sub MyThemeCloseShowsTheSettingsAgainWithoutSaving()
+    Public Sub MyThemeCloseOrCloseBoxShowsTheSettingsAgainWithoutSaving()
         WriteSettings("[Lang_Setting]", "Lang=en", "[Styles]", "My Theme=11", "[My Theme]", "iwall=/old/internet.png")
         Dim config As frmconfig = OpenSettings()
         config.listwall.SelectedItem = "My Theme"
@@ -130,6 +130,26 @@ Public Class SettingsDialogTests
         theme.btnmythemeclose.PerformClick()
         Assert.True(config.Visible)
         Assert.Equal("/old/internet.png", ReadIni("settings.ini", "My Theme", "iwall"))
+
+        config.btnmytheme.PerformClick()
+        Assert.False(config.Visible)
+        Easy_Mode_XP.My.MyProject.Forms.mytheme.Close()
+        Assert.True(config.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ColourDialogCancelKeepsBothSwatches()
+        WriteSettings("[Lang_Setting]", "Lang=en", "[Specials]", "btnmoreon=true")
+        Dim config As frmconfig = OpenSettings()
+        config.color.Color = Color.Green
+        config.piccolor.BackColor = Color.Red
+        config.piccolor2.BackColor = Color.Blue
+        For Each link As LinkLabel In {config.llbackcolor, config.llcaptioncolor}
+            AnswerMessageBoxes(DialogResult.Cancel)
+            GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        Next
+        Assert.Equal(Color.Red, config.piccolor.BackColor)
+        Assert.Equal(Color.Blue, config.piccolor2.BackColor)
     End Sub
 
 End Class
