@@ -1,8 +1,6 @@
 Partial Public Class frmmain
     Inherits System.Windows.Forms.Form
-#Region " Windows Form Designer generated code "
 
-#End Region
     ''' <summary>
     ''' Each of the sections w0 to w13 in settings.ini, in the program folder, drives the button of
     ''' the same name. The file path is rebuilt and the file re-read for every key.

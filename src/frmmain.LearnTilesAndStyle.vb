@@ -1,10 +1,6 @@
 Partial Public Class frmmain
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
 #Region "Learn"
     ''' <summary>
     ''' Applies the settings.ini entries for buttons l0 to l13 on the learning page. Each button has
