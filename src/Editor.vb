@@ -684,7 +684,7 @@ Public Class Editor
     ''' Deletes the selected button's section after a Yes/No prompt in the current language. If Lang
     ''' is not one of de, en, fr, it, sp or ru, no prompt appears and nothing is deleted.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelete.Click
+    Private Sub btndelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelete.Click
         '****************DeleteButton*************************************
         If GetINI(Application.StartupPath & "\settings.ini", "Lang_Setting", "Lang") = "de" Then
             Dim msgSet As MsgBoxResult = _
@@ -797,7 +797,7 @@ MsgBox(GetINI(Application.StartupPath & "\lang\langru.ini", "Language_RU", "msgb
     ''' <summary>
     ''' Application.Restart ends this process and starts a new instance of the application.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnrestart.Click
+    Private Sub btnrestart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnrestart.Click
         Application.Restart()
     End Sub
 

@@ -516,7 +516,7 @@ Public Class frmconfig
     ''' Closes without writing anything. Changes on the tabs are lost unless Save or Rename was used
     ''' first.
     ''' </summary>
-    Private Sub Button2_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles btnclose.Click
+    Private Sub btnclose_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles btnclose.Click
         Close()
     End Sub
 
@@ -529,7 +529,7 @@ Public Class frmconfig
         txtstyle.Tag = txtstyle.Text
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
+    Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         SaveConfig(txtstyle.Text) 'Save Config in Ini
     End Sub
 
@@ -551,7 +551,7 @@ Public Class frmconfig
     ''' own box is ticked, so the chain stops after one step. Unticking the current box ticks none,
     ''' so no language may be selected when saving.
     ''' </summary>
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkde.CheckedChanged
+    Private Sub checkde_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkde.CheckedChanged
         If checkde.Checked = True Then
             Me.checken.Checked = False
             Me.checkfr.Checked = False
@@ -574,7 +574,7 @@ Public Class frmconfig
         End If
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llbackcolor.LinkClicked
+    Private Sub llbackcolor_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llbackcolor.LinkClicked
         ' One ColorDialog serves both swatches, so it opens on whichever colour was last chosen
         ' for either. Cancel keeps the swatch's own colour.
         If color.ShowDialog() = DialogResult.OK Then piccolor.BackColor = color.Color
@@ -639,7 +639,7 @@ Public Class frmconfig
     ''' once, without a restart. Errors are skipped line by line. An empty text box is stored as an
     ''' empty value.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnrename.Click
+    Private Sub btnrename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnrename.Click
         On Error Resume Next
         btnsave.Enabled = False
         ' The target file follows the Lang saved in settings.ini, not the box ticked on the

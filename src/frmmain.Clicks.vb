@@ -808,7 +808,7 @@ Partial Public Class frmmain
     ''' <summary>
     ''' Unlike the toolbar's other website button, this help link is disabled in move mode.
     ''' </summary>
-    Private Sub h1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles asuss.Click
+    Private Sub asuss_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles asuss.Click
         ' A failure to open the link, for example when no program is registered for web addresses,
         ' is swallowed.
         On Error Resume Next
@@ -821,7 +821,7 @@ Partial Public Class frmmain
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnaemxp.Click
+    Private Sub btnaemxp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnaemxp.Click
         ' Move mode is tested first, so in move mode the about window's Focus is never called and
         ' the window is neither focused nor shown.
         If btnmove.Checked = True Then
@@ -860,7 +860,7 @@ Partial Public Class frmmain
     ''' restores this window. Hide keeps the form and its current state alive rather than closing
     ''' it.
     ''' </summary>
-    Private Sub FullDesktopModeToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfdm.Click, rcfdm.Click, ToolStripButton17.Click
+    Private Sub btnfdm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfdm.Click, rcfdm.Click, ToolStripButton17.Click
         Me.Hide()
         noti.Visible = True
     End Sub
@@ -914,7 +914,7 @@ Partial Public Class frmmain
         frmconfig.Show()
     End Sub
 
-    Private Sub AboutEasyModeXPToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btna.Click
+    Private Sub btna_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btna.Click
         ' Second about entry. The guard is identical to the one on the emxpi item.
         If frminfo.Focus = MaximizeBox Then
             Exit Sub

@@ -8,7 +8,7 @@ Partial Public Class frmmain
     ''' the menu was opened for from keyboard focus alone, using 84 independent If blocks (six tabs
     ''' of fourteen buttons), one per button.
     ''' </summary>
-    Private Sub TestToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles btncontexteditor.Click
+    Private Sub btncontexteditor_Click(sender As Object, e As EventArgs) Handles btncontexteditor.Click
 
         ' Only one control holds keyboard focus at a time, and a block that acts shows Editor,
         ' which takes focus away from this form. So at most one block does its work per click, and

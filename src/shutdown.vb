@@ -113,7 +113,7 @@ ByVal Key As String, Optional ByVal DefaultValue As String = "") As String
     ''' <summary>
     ''' Application.Exit closes every open form of the shell, not only this window.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnshutexit.Click
+    Private Sub btnshutexit_Click(sender As Object, e As EventArgs) Handles btnshutexit.Click
         Application.Exit()
     End Sub
 
@@ -121,7 +121,7 @@ ByVal Key As String, Optional ByVal DefaultValue As String = "") As String
     ''' MouseHover fires only after the pointer has rested on the button, so the highlight appears
     ''' with a short delay.
     ''' </summary>
-    Private Sub Button1_MouseHover(sender As Object, e As EventArgs) Handles btnshutexit.MouseHover
+    Private Sub btnshutexit_MouseHover(sender As Object, e As EventArgs) Handles btnshutexit.MouseHover
         btnshutexit.ForeColor = Color.Black
         btnshutexit.Image = My.Resources.shutdownblue
         btnshutexit.Cursor = Cursors.Hand
@@ -131,7 +131,7 @@ ByVal Key As String, Optional ByVal DefaultValue As String = "") As String
     ''' These values must match the designer settings, so the button looks the same before and after
     ''' a hover. The same holds for the other three buttons.
     ''' </summary>
-    Private Sub Button1_MouseLeave(sender As Object, e As EventArgs) Handles btnshutexit.MouseLeave
+    Private Sub btnshutexit_MouseLeave(sender As Object, e As EventArgs) Handles btnshutexit.MouseLeave
         btnshutexit.ForeColor = Color.DimGray
         btnshutexit.Image = My.Resources.shutdownbtn
         btnshutexit.Cursor = Cursors.Default
