@@ -72,8 +72,7 @@ Public Class Editor
         Dim Content As String = GetINI(Application.StartupPath & "\settings.ini", Number, "Tab_Button")
         Dim Path As String = GetINI(Application.StartupPath & "\settings.ini", Number, "app_path")
         Dim nam As String = GetINI(Application.StartupPath & "\settings.ini", Number, "btn_caption")
-        Dim Teston As String = GetINI(Application.StartupPath & "\settings.ini", Number, "Visible")
-        Dim Testoff As String = GetINI(Application.StartupPath & "\settings.ini", Number, "Visible")
+        Dim Visibility As String = GetINI(Application.StartupPath & "\settings.ini", Number, "Visible")
         Dim icon As String = GetINI(Application.StartupPath & "\settings.ini", Number, "Iconpath")
 
         listtab.Text = Content
@@ -81,11 +80,11 @@ Public Class Editor
         txtname.Text = nam
         ' IIf picks one of the two check boxes and only that box is ticked; the CheckedChanged
         ' handlers then untick its partner. "y" ticks checkon; any other value ticks checkoff.
-        IIf(Teston = "y", checkon, checkoff).Checked = True
+        IIf(Visibility = "y", checkon, checkoff).Checked = True
         ' This line runs second, so it decides the result: "n" leaves checkoff ticked and any
         ' other value ticks checkon. For example, "y" ends online, "n" ends offline, and a missing
         ' or empty Visible key ends online.
-        IIf(Testoff = "n", checkoff, checkon).Checked = True
+        IIf(Visibility = "n", checkoff, checkon).Checked = True
         txticon.Text = icon
 
         btnrestart.Enabled = True

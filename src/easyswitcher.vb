@@ -132,7 +132,6 @@ Public Class easyswitcher
     Private Sub listprocesses()
         Dim i As Integer
         Dim objProcess As Process
-        Dim newInfo As MyProcInfo
         Dim aProcesses() As Process
 
         aProcesses = Process.GetProcesses()
@@ -145,9 +144,6 @@ Public Class easyswitcher
             ' Only processes with a main window are listed.
             If objProcess.MainWindowHandle <> IntPtr.Zero Then
                 Me.ListBox1.Items.Add(New MyProcInfo(objProcess))
-            End If
-            If objProcess.MainWindowHandle <> IntPtr.Zero Then
-                newInfo = New MyProcInfo(objProcess)
             End If
         Next
 

@@ -20,7 +20,7 @@ Partial Public Class frmmain
             ' filled in only when the two differ. The same test is repeated in every block, so any
             ' change to it has to be made in all 84 places.
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 ' Show comes before the two assignments. On the first Show the editor's Load runs,
                 ' so anything Load writes into txtnr or listtab is overwritten by the next two
@@ -40,7 +40,7 @@ Partial Public Class frmmain
         ' editor opens preset to the wrong entry.
         If i1.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i1"
@@ -49,7 +49,7 @@ Partial Public Class frmmain
         End If
         If i2.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i2"
@@ -58,7 +58,7 @@ Partial Public Class frmmain
         End If
         If i3.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i3"
@@ -67,7 +67,7 @@ Partial Public Class frmmain
         End If
         If i4.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i4"
@@ -76,7 +76,7 @@ Partial Public Class frmmain
         End If
         If i5.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i5"
@@ -85,7 +85,7 @@ Partial Public Class frmmain
         End If
         If i6.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i6"
@@ -94,7 +94,7 @@ Partial Public Class frmmain
         End If
         If i7.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i7"
@@ -103,7 +103,7 @@ Partial Public Class frmmain
         End If
         If i8.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i8"
@@ -112,7 +112,7 @@ Partial Public Class frmmain
         End If
         If i9.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i9"
@@ -121,7 +121,7 @@ Partial Public Class frmmain
         End If
         If i10.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i10"
@@ -130,7 +130,7 @@ Partial Public Class frmmain
         End If
         If i11.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i11"
@@ -139,7 +139,7 @@ Partial Public Class frmmain
         End If
         If i12.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i12"
@@ -148,7 +148,7 @@ Partial Public Class frmmain
         End If
         If i13.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "i13"
@@ -159,7 +159,7 @@ Partial Public Class frmmain
         ' offset of one, so w9 goes with "Work - Button 10".
         If w0.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w0"
@@ -168,7 +168,7 @@ Partial Public Class frmmain
         End If
         If w1.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w1"
@@ -177,7 +177,7 @@ Partial Public Class frmmain
         End If
         If w2.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w2"
@@ -186,7 +186,7 @@ Partial Public Class frmmain
         End If
         If w3.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w3"
@@ -195,7 +195,7 @@ Partial Public Class frmmain
         End If
         If w4.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w4"
@@ -204,7 +204,7 @@ Partial Public Class frmmain
         End If
         If w5.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w5"
@@ -213,7 +213,7 @@ Partial Public Class frmmain
         End If
         If w6.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w6"
@@ -222,7 +222,7 @@ Partial Public Class frmmain
         End If
         If w7.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w7"
@@ -231,7 +231,7 @@ Partial Public Class frmmain
         End If
         If w8.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w8"
@@ -240,7 +240,7 @@ Partial Public Class frmmain
         End If
         If w9.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w9"
@@ -249,7 +249,7 @@ Partial Public Class frmmain
         End If
         If w10.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w10"
@@ -258,7 +258,7 @@ Partial Public Class frmmain
         End If
         If w11.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w11"
@@ -267,7 +267,7 @@ Partial Public Class frmmain
         End If
         If w12.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w12"
@@ -276,7 +276,7 @@ Partial Public Class frmmain
         End If
         If w13.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "w13"
@@ -287,7 +287,7 @@ Partial Public Class frmmain
         ' Button 5".
         If l0.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l0"
@@ -296,7 +296,7 @@ Partial Public Class frmmain
         End If
         If l1.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l1"
@@ -305,7 +305,7 @@ Partial Public Class frmmain
         End If
         If l2.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l2"
@@ -314,7 +314,7 @@ Partial Public Class frmmain
         End If
         If l3.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l3"
@@ -323,7 +323,7 @@ Partial Public Class frmmain
         End If
         If l4.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l4"
@@ -332,7 +332,7 @@ Partial Public Class frmmain
         End If
         If l5.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l5"
@@ -341,7 +341,7 @@ Partial Public Class frmmain
         End If
         If l6.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l6"
@@ -350,7 +350,7 @@ Partial Public Class frmmain
         End If
         If l7.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l7"
@@ -359,7 +359,7 @@ Partial Public Class frmmain
         End If
         If l8.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l8"
@@ -368,7 +368,7 @@ Partial Public Class frmmain
         End If
         If l9.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l9"
@@ -377,7 +377,7 @@ Partial Public Class frmmain
         End If
         If l10.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l10"
@@ -386,7 +386,7 @@ Partial Public Class frmmain
         End If
         If l11.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l11"
@@ -395,7 +395,7 @@ Partial Public Class frmmain
         End If
         If l12.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l12"
@@ -404,7 +404,7 @@ Partial Public Class frmmain
         End If
         If l13.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "l13"
@@ -415,7 +415,7 @@ Partial Public Class frmmain
         ' 13".
         If p0.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p0"
@@ -424,7 +424,7 @@ Partial Public Class frmmain
         End If
         If p1.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p1"
@@ -433,7 +433,7 @@ Partial Public Class frmmain
         End If
         If p2.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p2"
@@ -442,7 +442,7 @@ Partial Public Class frmmain
         End If
         If p3.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p3"
@@ -451,7 +451,7 @@ Partial Public Class frmmain
         End If
         If p4.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p4"
@@ -460,7 +460,7 @@ Partial Public Class frmmain
         End If
         If p5.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p5"
@@ -469,7 +469,7 @@ Partial Public Class frmmain
         End If
         If p6.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p6"
@@ -478,7 +478,7 @@ Partial Public Class frmmain
         End If
         If p7.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p7"
@@ -487,7 +487,7 @@ Partial Public Class frmmain
         End If
         If p8.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p8"
@@ -496,7 +496,7 @@ Partial Public Class frmmain
         End If
         If p9.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p9"
@@ -505,7 +505,7 @@ Partial Public Class frmmain
         End If
         If p10.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p10"
@@ -514,7 +514,7 @@ Partial Public Class frmmain
         End If
         If p11.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p11"
@@ -523,7 +523,7 @@ Partial Public Class frmmain
         End If
         If p12.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p12"
@@ -532,7 +532,7 @@ Partial Public Class frmmain
         End If
         If p13.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "p13"
@@ -543,7 +543,7 @@ Partial Public Class frmmain
         ' "Settings - Button 1".
         If s0.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s0"
@@ -552,7 +552,7 @@ Partial Public Class frmmain
         End If
         If s1.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s1"
@@ -561,7 +561,7 @@ Partial Public Class frmmain
         End If
         If s2.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s2"
@@ -570,7 +570,7 @@ Partial Public Class frmmain
         End If
         If s3.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s3"
@@ -579,7 +579,7 @@ Partial Public Class frmmain
         End If
         If s4.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s4"
@@ -588,7 +588,7 @@ Partial Public Class frmmain
         End If
         If s5.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s5"
@@ -597,7 +597,7 @@ Partial Public Class frmmain
         End If
         If s6.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s6"
@@ -606,7 +606,7 @@ Partial Public Class frmmain
         End If
         If s7.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s7"
@@ -615,7 +615,7 @@ Partial Public Class frmmain
         End If
         If s8.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s8"
@@ -624,7 +624,7 @@ Partial Public Class frmmain
         End If
         If s9.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s9"
@@ -633,7 +633,7 @@ Partial Public Class frmmain
         End If
         If s10.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s10"
@@ -642,7 +642,7 @@ Partial Public Class frmmain
         End If
         If s11.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s11"
@@ -651,7 +651,7 @@ Partial Public Class frmmain
         End If
         If s12.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s12"
@@ -660,7 +660,7 @@ Partial Public Class frmmain
         End If
         If s13.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "s13"
@@ -672,7 +672,7 @@ Partial Public Class frmmain
         ' 1".
         If f0.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f0"
@@ -681,7 +681,7 @@ Partial Public Class frmmain
         End If
         If f1.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f1"
@@ -690,7 +690,7 @@ Partial Public Class frmmain
         End If
         If f2.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f2"
@@ -699,7 +699,7 @@ Partial Public Class frmmain
         End If
         If f3.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f3"
@@ -708,7 +708,7 @@ Partial Public Class frmmain
         End If
         If f4.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f4"
@@ -717,7 +717,7 @@ Partial Public Class frmmain
         End If
         If f5.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f5"
@@ -726,7 +726,7 @@ Partial Public Class frmmain
         End If
         If f6.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f6"
@@ -735,7 +735,7 @@ Partial Public Class frmmain
         End If
         If f7.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f7"
@@ -744,7 +744,7 @@ Partial Public Class frmmain
         End If
         If f8.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f8"
@@ -753,7 +753,7 @@ Partial Public Class frmmain
         End If
         If f9.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f9"
@@ -762,7 +762,7 @@ Partial Public Class frmmain
         End If
         If f10.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f10"
@@ -771,7 +771,7 @@ Partial Public Class frmmain
         End If
         If f11.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f11"
@@ -780,7 +780,7 @@ Partial Public Class frmmain
         End If
         If f12.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f12"
@@ -791,7 +791,7 @@ Partial Public Class frmmain
         ' fifteenth button on any tab needs a block of its own.
         If f13.Focused = True Then
             If Editor.Focus = MaximizeBox = True Then
-                'pÅ™Ã­pad, Å¾e je editor otevÅ™enej
+                'případ, že je editor otevřenej
             Else
                 Editor.Show()
                 Editor.txtnr.Text = "f13"

@@ -147,7 +147,6 @@ Public Class webcam
         If lstDevices.Items.Count > 0 Then
             btnStart.Enabled = True
             lstDevices.SelectedIndex = 0
-            btnStart.Enabled = True
         Else
             lstDevices.Items.Add("No Capture Device")
             btnStart.Enabled = False
